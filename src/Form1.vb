@@ -19,8 +19,13 @@ Public Class Form1
         Dim Total As Double
 
         ' Multiplication binds first: 1000, 12, 5 gives 1060. CDbl throws on blank or non-numeric
-        ' text.
-        Total = CDbl(TextBoxPrincipalAmount.Text) + CDbl(TextBoxNoOfMonths.Text) * CDbl(TextBoxInterestPerMonth.Text)
+        ' text, which is reported and leaves Total as it was.
+        Try
+            Total = CDbl(TextBoxPrincipalAmount.Text) + CDbl(TextBoxNoOfMonths.Text) * CDbl(TextBoxInterestPerMonth.Text)
+        Catch ex As InvalidCastException
+            MsgBox("Principal Amount, No of Months and Interest / Month must each be a number.", MsgBoxStyle.Exclamation)
+            Exit Sub
+        End Try
         TextBoxTotal.Text = CStr(Total)
     End Sub
 

@@ -51,11 +51,23 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
-    Public Sub BlankFieldMakesCalculateThrow()
-        Using form = ShownWith("1000", "", "5")
-            Assert.Throws(Of InvalidCastException)(Sub() form.ButtonCalculate.PerformClick())
-            Assert.Equal("", form.TextBoxTotal.Text)
-        End Using
+    Public Sub BlankFieldIsReportedAndLeavesTotal()
+        Dim reported As Form = Nothing
+        Dim closeMessage As EventHandler = Sub(sender, e)
+                                               For Each open As Form In Application.OpenForms
+                                                   If open.Modal Then reported = open : open.Close() : Exit For
+                                               Next
+                                           End Sub
+        AddHandler Application.Idle, closeMessage
+        Try
+            Using form = ShownWith("1000", "", "5")
+                form.ButtonCalculate.PerformClick()
+                Assert.NotNull(reported)
+                Assert.Equal("", form.TextBoxTotal.Text)
+            End Using
+        Finally
+            RemoveHandler Application.Idle, closeMessage
+        End Try
     End Sub
 
 End Class
