@@ -9,21 +9,29 @@ Public Class Form1Tests
         Return form
     End Function
 
+    ''' <summary>
+    ''' Runs an action that starts a message loop, and closes the first open form that fits once the
+    ''' loop is idle; returns that form, or Nothing.
+    ''' </summary>
+    Private Shared Function FormClosedWhile(fits As Func(Of Form, Boolean), run As Action) As Form
+        Dim closed As Form = Nothing
+        Dim closeFirstFit As EventHandler = Sub(sender, e)
+                                                For Each open As Form In Application.OpenForms
+                                                    If closed Is Nothing AndAlso fits(open) Then closed = open : open.Close() : Exit For
+                                                Next
+                                            End Sub
+        AddHandler Application.Idle, closeFirstFit
+        Try
+            run()
+        Finally
+            RemoveHandler Application.Idle, closeFirstFit
+        End Try
+        Return closed
+    End Function
+
     <Fact>
     Public Sub StartOpensForm1()
-        Dim opened As Form = Nothing
-        Dim closeFirstForm As EventHandler = Sub(sender, e)
-                                                 If opened Is Nothing AndAlso Application.OpenForms.Count > 0 Then
-                                                     opened = Application.OpenForms(0)
-                                                     opened.Close()
-                                                 End If
-                                             End Sub
-        AddHandler Application.Idle, closeFirstForm
-        Try
-            GetType(Form1).Assembly.EntryPoint.Invoke(Nothing, Nothing)
-        Finally
-            RemoveHandler Application.Idle, closeFirstForm
-        End Try
+        Dim opened = FormClosedWhile(Function(open) True, Sub() GetType(Form1).Assembly.EntryPoint.Invoke(Nothing, Nothing))
         Assert.IsType(Of Form1)(opened)
     End Sub
 
@@ -52,22 +60,11 @@ Public Class Form1Tests
 
     <Fact>
     Public Sub BlankFieldIsReportedAndLeavesTotal()
-        Dim reported As Form = Nothing
-        Dim closeMessage As EventHandler = Sub(sender, e)
-                                               For Each open As Form In Application.OpenForms
-                                                   If open.Modal Then reported = open : open.Close() : Exit For
-                                               Next
-                                           End Sub
-        AddHandler Application.Idle, closeMessage
-        Try
-            Using form = ShownWith("1000", "", "5")
-                form.ButtonCalculate.PerformClick()
-                Assert.NotNull(reported)
-                Assert.Equal("", form.TextBoxTotal.Text)
-            End Using
-        Finally
-            RemoveHandler Application.Idle, closeMessage
-        End Try
+        Using form = ShownWith("1000", "", "5")
+            Dim reported = FormClosedWhile(Function(open) open.Modal, Sub() form.ButtonCalculate.PerformClick())
+            Assert.NotNull(reported)
+            Assert.Equal("", form.TextBoxTotal.Text)
+        End Using
     End Sub
 
 End Class
